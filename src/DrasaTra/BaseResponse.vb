@@ -58,6 +58,16 @@ Namespace DrasaTra
     End Class
 
 
+    <Reflection.Obfuscation(ApplyToMembers:=True, Exclude:=True, Feature:="renaming", StripAfterObfuscation:=False)> Public Class EdgeSidecarToChildren
+        Public Property edges() As SidecarEdge()
+    End Class
+
+    <Reflection.Obfuscation(ApplyToMembers:=True, Exclude:=True, Feature:="renaming", StripAfterObfuscation:=False)> Public Class ThumbnailResource
+        Public Property src() As String
+        Public Property config_width() As Integer
+        Public Property config_height() As Integer
+    End Class
+
     <Reflection.Obfuscation(ApplyToMembers:=True, Exclude:=True, Feature:="renaming", StripAfterObfuscation:=False)> Public Class ExploreMedia
         ''' <summary>
         ''' The double underscore matches the key as it stands. Renaming the property would stop it
@@ -66,17 +76,17 @@ Namespace DrasaTra
         Public Property __typename() As String
         Public Property id() As String
         Public Property comments_disabled() As Boolean
-        Public Property dimensions() As Dimensions
+        Public Property dimensions() As ExploreDimensions
         Public Property display_url() As String
         Public Property edge_liked_by() As ExploreEdgeLikedBy
-        Public Property edge_media_preview_like() As EdgeMediaPreviewLike
+        Public Property edge_media_preview_like() As ExploreEdgeLikedBy
         Public Property edge_media_to_caption() As ExploreEdgeMediaToCaption
         Public Property edge_media_to_comment() As ExploreEdgeMediaToComment
         ''' <summary>
         ''' Missing flags read as False.
         ''' </summary>
         Public Property is_video() As Boolean
-        Public Property owner() As Owner
+        Public Property owner() As ExploreOwner
         Public Property shortcode() As String
         Public Property taken_at_timestamp() As Integer
         Public Property thumbnail_src() As String
@@ -95,7 +105,7 @@ Namespace DrasaTra
     End Class
 
     <Reflection.Obfuscation(ApplyToMembers:=True, Exclude:=True, Feature:="renaming", StripAfterObfuscation:=False)> Public Class EdgeTopicalExplore
-        Public Property page_info() As PageInfo
+        Public Property page_info() As ExplorePageInfo
         Public Property edges() As ExploreEdge()
     End Class
 

@@ -21,7 +21,8 @@ Public Class frmFilters
     End Sub
 
     Private Sub frmFilters_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
+        ThemeHelper.LoadThemeForm(Me)
+        ApplyThemeForm(CInt(SettingsProvider.Current.ColorScheme))
     End Sub
 
     ''' <summary>
@@ -66,7 +67,7 @@ Public Class frmFilters
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-
+        Me.Close()
     End Sub
 End Class
 End Namespace
