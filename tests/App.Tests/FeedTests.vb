@@ -6,7 +6,7 @@ Public Class FeedTests
             ""owner"": {""id"": ""42""}, ""edge_liked_by"": {""count"": 12}, ""edge_media_preview_like"": {""count"": 9},
             ""edge_media_to_comment"": {""count"": 3}, ""edge_media_to_caption"": {""edges"": [{""node"": {""text"": ""Sunset""}}]},
             ""thumbnail_resources"": [{""src"": ""t150.jpg"", ""config_width"": 150, ""config_height"": 150}],
-            ""edge_sidecar_to_children"": {""edges"": [{""node"": {""media"": {""__typename"": ""GraphVideo"", ""id"": ""18"", ""is_video"": true}}}]}
+            ""edge_sidecar_to_children"": {""edges"": [{""node"": {""media"": {""__typename"": ""GraphVideo"", ""id"": ""18"", ""is_video"": true, ""edge_media_to_caption"": {}}}}]}
         }}}]}}}"
 
     <Fact>
@@ -31,7 +31,7 @@ Public Class FeedTests
         Dim child As ExploreMedia = media.edge_sidecar_to_children.edges(0).node.media
         Assert.Equal("GraphVideo", child.__typename)
         Assert.True(child.is_video)
-        Assert.Null(child.edge_media_to_caption)
+        Assert.Null(child.edge_media_to_caption.edges)
         Assert.Null(child.owner)
         Assert.False(media.is_video)
     End Sub
