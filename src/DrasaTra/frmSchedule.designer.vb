@@ -138,7 +138,7 @@ Partial Class frmSchedule
         Me.ActionCombo.Name = "ActionCombo"
         Me.ActionCombo.Size = New System.Drawing.Size(174, 23)
         Me.ActionCombo.TabIndex = 69
-        Me.ActionCombo.Text = "AM"
+        Me.ActionCombo.Text = ""
         '
         'IntervalText
         '

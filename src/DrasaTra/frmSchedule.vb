@@ -41,9 +41,8 @@ Public Class frmSchedule
                 Exit Sub
             End If
 
-            ' The designer gives ActionCombo the initial text "AM", so this rejects an action that
-            ' was never chosen.
-            If ActionCombo.Text = "AM" Then
+            ' An action that was not picked from the list, typed or left empty, is rejected.
+            If ActionCombo.SelectedItem Is Nothing Then
                 MsgBox("Please choose a valid Action.")
                 ActionCombo.Focus()
                 Exit Sub

@@ -65,6 +65,18 @@ Public Class ScheduleTests
     End Sub
 
     <Fact>
+    Public Sub OkRefusesAnActionThatWasClearedInsteadOfPicked()
+        Dim frm As frmSchedule = Open(Of frmSchedule)()
+        frm.SchedulingOnRadio.Checked = True
+        frm.ActionCombo.Text = ""
+        frm.IntervalText.Text = "2"
+
+        Assert.Equal({"Please choose a valid Action."}, MessageBoxTexts(AddressOf frm.OkButton.PerformClick))
+        Settings.Reload()
+        Assert.Equal("", Settings.txtSchedulingInterval)
+    End Sub
+
+    <Fact>
     Public Sub CancelClosesWithoutSaving()
         Dim frm As frmSchedule = Open(Of frmSchedule)()
         frm.IntervalText.Text = "4"
