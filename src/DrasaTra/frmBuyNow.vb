@@ -11,11 +11,11 @@ Public Class frmBuyNow
 
     End Sub
 
-    Private Sub NButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButton.Click
+    Private Sub CancelButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButton.Click
         Me.Close()
     End Sub
 
-    Private Sub NButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BuySingleButton.Click
+    Private Sub BuySingleButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BuySingleButton.Click
 
     End Sub
 
@@ -69,7 +69,7 @@ Public Class frmBuyNow
 
     End Sub
 
-    Private Sub Label1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BulkLicensingLabel.Click
+    Private Sub BulkLicensingLabel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BulkLicensingLabel.Click
 
     End Sub
 End Class

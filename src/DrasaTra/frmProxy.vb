@@ -1,6 +1,6 @@
 Namespace DrasaTra
 Public Class frmProxy
-    Private Sub frmProxy_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NGrouper1.Click
+    Private Sub NGrouper1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NGrouper1.Click
 
     End Sub
 

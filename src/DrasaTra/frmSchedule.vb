@@ -1,7 +1,7 @@
 Namespace DrasaTra
 Public Class frmSchedule
 
-    Private Sub frmSchedule_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartGroup.Enter
+    Private Sub StartGroup_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartGroup.Enter
 
     End Sub
 
