@@ -14,10 +14,6 @@ Friend Module ThemeHelper
         If nscheme <> 0 Then SetScheme(frm.Controls, nscheme)
     End Sub
 
-    Friend Sub CS(ByVal frm As Form)
-        LoadThemeForm(frm)
-    End Sub
-
     Private Sub SetScheme(ByVal ctrls As Control.ControlCollection, ByVal nscheme As Integer)
         ' Controls without a Palette, such as plain Labels, fail the late-bound assignment and are
         ' skipped.

@@ -5,7 +5,7 @@ Public Class frmProxy
     End Sub
 
     Private Sub frmProxy_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ThemeHelper.CS(Me)
+        ThemeHelper.LoadThemeForm(Me)
 
         'things with colors
         ColorControls(CInt(SettingsProvider.DBsettings.ColorScheme))
