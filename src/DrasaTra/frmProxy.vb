@@ -8,10 +8,10 @@ Public Class frmProxy
         ThemeHelper.LoadThemeForm(Me)
 
         'things with colors
-        ColorControls(CInt(SettingsProvider.DBsettings.ColorScheme))
-        txtProxy.Text = SettingsProvider.DBsettings.txtProxy
-        txtPort.Text = SettingsProvider.DBsettings.txtPort
-        chkEnableProxy.Checked = SettingsProvider.DBsettings.chkEnableProxy
+        ColorControls(CInt(SettingsProvider.Current.ColorScheme))
+        txtProxy.Text = SettingsProvider.Current.txtProxy
+        txtPort.Text = SettingsProvider.Current.txtPort
+        chkEnableProxy.Checked = SettingsProvider.Current.chkEnableProxy
         chkEnableProxy_CheckedChanged(Nothing, Nothing)
     End Sub
 
@@ -48,10 +48,10 @@ Public Class frmProxy
 
         ' The address and port are stored even when the proxy is disabled, so they reappear the
         ' next time the dialog opens.
-        SettingsProvider.DBsettings.txtProxy = txtProxy.Text
-        SettingsProvider.DBsettings.txtPort = txtPort.Text
-        SettingsProvider.DBsettings.chkEnableProxy = chkEnableProxy.Checked
-        SettingsProvider.DBsettings.Save()
+        SettingsProvider.Current.txtProxy = txtProxy.Text
+        SettingsProvider.Current.txtPort = txtPort.Text
+        SettingsProvider.Current.chkEnableProxy = chkEnableProxy.Checked
+        SettingsProvider.Current.Save()
         Me.Close()
     End Sub
 
