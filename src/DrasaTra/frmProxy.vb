@@ -19,7 +19,7 @@ Public Class frmProxy
         On Error Resume Next
         For Each obj In Me.Controls
             If TypeOf obj IsNot DateTimePicker Then
-                obj.Palette.colorscheme = Theme
+                obj.Palette.Scheme = Theme
             End If
         Next
 
