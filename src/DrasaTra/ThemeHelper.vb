@@ -10,7 +10,7 @@ Friend Module ThemeHelper
     ''' form as designed.
     ''' </summary>
     Friend Sub LoadThemeForm(ByVal frm As Form)
-        Dim nscheme As Integer = CInt(SettingsProvider.Current.ColorScheme)
+        Dim nscheme As Integer = SettingsProvider.Current.ColorScheme
         If nscheme <> 0 Then SetScheme(frm.Controls, nscheme)
     End Sub
 

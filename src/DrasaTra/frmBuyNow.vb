@@ -38,7 +38,7 @@ Public Class frmBuyNow
 
     Private Sub frmBuyNow_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ThemeHelper.LoadThemeForm(Me)
-        setColorScheme(CInt(SettingsProvider.Current.ColorScheme))
+        setColorScheme(SettingsProvider.Current.ColorScheme)
     End Sub
 
     Private Sub setColorScheme(ByVal nscheme As Integer)

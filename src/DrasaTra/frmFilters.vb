@@ -22,7 +22,7 @@ Public Class frmFilters
 
     Private Sub frmFilters_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ThemeHelper.LoadThemeForm(Me)
-        ApplyThemeForm(CInt(SettingsProvider.Current.ColorScheme))
+        ApplyThemeForm(SettingsProvider.Current.ColorScheme)
     End Sub
 
     ''' <summary>

@@ -8,7 +8,7 @@ Public Class frmProxy
         ThemeHelper.LoadThemeForm(Me)
 
         'things with colors
-        ColorControls(CInt(SettingsProvider.Current.ColorScheme))
+        ColorControls(SettingsProvider.Current.ColorScheme)
         txtProxy.Text = SettingsProvider.Current.txtProxy
         txtPort.Text = SettingsProvider.Current.txtPort
         chkEnableProxy.Checked = SettingsProvider.Current.chkEnableProxy
