@@ -311,6 +311,6 @@ Partial Class frmSchedule
     Friend WithEvents IntervalText As Nevron.UI.WinForm.Controls.NTextBox
     Friend WithEvents Grouper As Nevron.UI.WinForm.Controls.NGrouper
     Friend WithEvents OkButton As Nevron.UI.WinForm.Controls.NButton
-    Friend WithEvents CancelButton As Nevron.UI.WinForm.Controls.NButton
+    Friend Shadows WithEvents CancelButton As Nevron.UI.WinForm.Controls.NButton
 End Class
 End Namespace
